@@ -265,15 +265,9 @@ Partial Public Class Form1
     Private Declare Auto Function Reset Lib "SerialMotorBoxDll.dll" () As Integer
     Private Declare Auto Function SetMotorAcceleration Lib "SerialMotorBoxDll.dll" (ByVal motorGroup As Short, ByVal motor As Short, ByVal acceleration As Integer) As Integer
     Private Declare Auto Function SetMotorSpeed Lib "SerialMotorBoxDll.dll" (ByVal motorGroup As Short, ByVal motor As Short, ByVal speed As Integer) As Integer
-    Private Declare Auto Function SetMotorInitialPosition Lib "SerialMotorBoxDll.dll" (ByVal motorGroup As Short, ByVal motor As Short, ByVal position As Integer) As Integer
     Private Declare Auto Function SetMotorAccelerationAllAxes Lib "SerialMotorBoxDll.dll" (ByVal motorGroup As Short, ByVal xAcceleration As Integer, ByVal yAcceleratoin As Integer, ByVal zAcceleration As Integer) As Integer
     Private Declare Auto Function SetMotorSpeedAllAxes Lib "SerialMotorBoxDll.dll" (ByVal motorGroup As Short, ByVal xSpeed As Integer, ByVal ySpeed As Integer, ByVal zSpeed As Integer) As Integer
     Private Declare Auto Function SetMotorInitialPositionAllAxes Lib "SerialMotorBoxDll.dll" (ByVal motorGroup As Short, ByVal xPosition As Integer, ByVal yPosition As Integer, ByVal zPosition As Integer) As Integer
-    ''' <summary>
-    ''' mode and waitState are Short. VB converts a Boolean True to -1, not 1, so a switch value
-    ''' passed here arrives as -1 or 0.
-    ''' </summary>
-    Private Declare Auto Function MoveMotor Lib "SerialMotorBoxDll.dll" (ByVal motorGroup As Short, ByVal motor As Short, ByVal steps As Integer, ByVal mode As Short, ByVal waitState As Short) As Integer
     Private Declare Auto Function MoveMotorAllAxes Lib "SerialMotorBoxDll.dll" (ByVal motorGroup As Short, ByVal xSteps As Integer, ByVal ySteps As Integer, ByVal zSteps As Integer, ByVal mode As Short, ByVal waitState As Short) As Integer
     ''' <summary>
     ''' Returns the position directly, while GetMotorPositionAllAxes returns positions through its
@@ -285,11 +279,6 @@ Partial Public Class Form1
     ''' literal or expression would discard the result.
     ''' </summary>
     Private Declare Auto Function GetMotorPositionAllAxes Lib "SerialMotorBoxDll.dll" (ByVal motorGroup As Short, ByRef xMotor As Integer, ByRef yMotor As Integer, ByRef zMotor As Integer) As Integer
-    Private Declare Auto Function HomeMotor Lib "SerialMotorBoxDll.dll" (ByVal motorGroup As Short, ByVal motor As Short) As Integer
-    ''' <summary>
-    ''' Homes a whole group in one call; HomeMotor takes the single axis instead.
-    ''' </summary>
-    Private Declare Auto Function HomeMotorAllAxes Lib "SerialMotorBoxDll.dll" (ByVal motorGroup As Short) As Integer
     ''' <summary>
     ''' Boolean parameters are marshaled by default as a 4-byte Win32 BOOL, so the DLL must read
     ''' them at that width.
@@ -308,28 +297,7 @@ Partial Public Class Form1
     ''' must fit that range before conversion.
     ''' </summary>
     Private Declare Auto Function SetDACOutput Lib "SerialMotorBoxDll.dll" (ByVal dacNumber As Short, ByVal dacValue As Short) As Integer
-    ''' <summary>
-    ''' The DLL writes the result into the caller's Short through ByRef. The Short is 16 bits wide,
-    ''' enough for the eight inputs shown on the LEDs.
-    ''' </summary>
-    Private Declare Auto Function ReadDigitalInputs Lib "SerialMotorBoxDll.dll" (ByRef digitalInputs As Short) As Integer
-    ''' <summary>
-    ''' Also ByRef, so the switch states come back in the caller's Short and not in the return
-    ''' value.
-    ''' </summary>
-    Private Declare Auto Function ReadKnobBoxSwitches Lib "SerialMotorBoxDll.dll" (ByRef digitalInputs As Short) As Integer
-    ''' <summary>
-    ''' One Short carries every output at once, so each call must hold the current state of all
-    ''' eight outputs, not only the one that changed.
-    ''' </summary>
-    Private Declare Auto Function SetDigitalOutputs Lib "SerialMotorBoxDll.dll" (ByVal digitalOutputs As Short) As Integer
     Private Declare Auto Function SetMotorHomeSpeed Lib "SerialMotorBoxDll.dll" (ByVal motorGroup As Short, ByVal motor As Short, ByVal speed As Integer) As Integer
-    Private Declare Auto Function HomeMotorBackoff Lib "SerialMotorBoxDll.dll" (ByVal motorGroup As Short) As Integer
-    ''' <summary>
-    ''' speed is a Byte, 0 to 255. Converting a larger Decimal or Integer with CByte throws
-    ''' OverflowException rather than wrapping.
-    ''' </summary>
-    Private Declare Auto Function HomeMotorSpeed Lib "SerialMotorBoxDll.dll" (ByVal motorGroup As Short, ByVal speed As Byte) As Integer
     'Define variables to be used for motor numbers
 
 End Class
