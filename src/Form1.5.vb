@@ -703,7 +703,7 @@ Partial Public Class Form1
         '
         Me.MotorHomeSpeedControl.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.MotorHomeSpeedControl.Location = New System.Drawing.Point(292, 20)
-        Me.MotorHomeSpeedControl.Maximum = New Decimal(New Integer() {10000, 0, 0, 0})
+        Me.MotorHomeSpeedControl.Maximum = New Decimal(New Integer() {9980, 0, 0, 0})
         Me.MotorHomeSpeedControl.Minimum = New Decimal(New Integer() {1, 0, 0, 0})
         Me.MotorHomeSpeedControl.Name = "MotorHomeSpeedControl"
         Me.MotorHomeSpeedControl.Size = New System.Drawing.Size(76, 20)

@@ -648,9 +648,7 @@ Partial Public Class Form1
 
         ' The spin-box value is scaled by 256 * 500 / 5000000, which is 0.0256 per unit, into the
         ' single byte the box takes for homing speed. For example, 1000 gives 25.6, which
-        ' Convert.ToByte rounds to 26. Convert.ToByte throws OverflowException once the result
-        ' rounds above 255 (values above about 9980) or below 0. It does so even with no box
-        ' connected, because this line runs before the connection check.
+        ' Convert.ToByte rounds to 26. The control's Maximum, 9980, gives 255, the largest byte.
         speedSettingChar = Convert.ToByte(256 * Me.MotorHomeSpeedControl.Value * 500 / 5000000)
 
         If (m_CommInitialized = True) Then
