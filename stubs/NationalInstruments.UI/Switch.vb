@@ -1,5 +1,6 @@
 ' Stand-in for the NI Measurement Studio Windows Forms controls: a two-state switch that a click
-' flips. It draws its caption above a slot whose lever stands at the top (or right) when on.
+' flips. It draws its caption above a slot whose lever stands green at the top (or right) when on
+' and grey at the bottom (or left) when off.
 Namespace NationalInstruments.UI.WindowsForms
 
     Public Class Switch
@@ -99,11 +100,9 @@ Namespace NationalInstruments.UI.WindowsForms
             Else
                 lever = New Rectangle(slot.Left, If(m_Value, slot.Top, slot.Bottom - slot.Height \ 2), slot.Width, slot.Height \ 2)
             End If
-            Using back As New SolidBrush(If(m_Value, Color.LimeGreen, Color.DimGray))
-                g.FillRectangle(back, slot)
-            End Using
+            g.FillRectangle(SystemBrushes.ControlLightLight, slot)
             g.DrawRectangle(SystemPens.ControlDarkDark, slot)
-            Using leverBrush As New SolidBrush(If(Enabled, SystemColors.ControlLight, SystemColors.Control))
+            Using leverBrush As New SolidBrush(If(m_Value, Color.LimeGreen, Color.DimGray))
                 g.FillRectangle(leverBrush, lever)
             End Using
             g.DrawRectangle(SystemPens.ControlDarkDark, lever)
