@@ -40,13 +40,13 @@ Public Class DigitalIOTests
     <Fact>
     Public Sub DigitalOutputsSendAllEightBitsOnceConnected()
         Using box As New RunningForm()
-            box.Run(Sub(f) DirectCast(f.Controls.Find("DigitalOutput3Control", True)(0), CheckBox).Checked = True)
+            box.Use(Of CheckBox)("DigitalOutput3Control", Sub(output) output.Checked = True)
             Assert.True(box.Find(Of Led)("DigitalOutputLed3").Value)
             Assert.Empty(box.Log())
 
             box.InitializeCommunication()
-            box.Run(Sub(f) DirectCast(f.Controls.Find("DigitalOutput7Control", True)(0), CheckBox).Checked = True)
-            box.Run(Sub(f) DirectCast(f.Controls.Find("DigitalOutput3Control", True)(0), CheckBox).Checked = False)
+            box.Use(Of CheckBox)("DigitalOutput7Control", Sub(output) output.Checked = True)
+            box.Use(Of CheckBox)("DigitalOutput3Control", Sub(output) output.Checked = False)
 
             Assert.Equal({"SetDigitalOutputs(136)", "SetDigitalOutputs(128)"}, box.Log())
             Assert.Equal({False, False, False, False, False, False, False, True}, Lit(box, "DigitalOutputLed"))

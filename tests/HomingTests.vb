@@ -38,10 +38,7 @@ Public Class HomingTests
             box.InitializeCommunication()
             box.SetValue("MotorHomeSpeedControl", 1000)
             box.Click("MotorHomeSpeedButton")
-            box.Run(Sub(f)
-                        Dim speed As NumericUpDown = DirectCast(f.Controls.Find("MotorHomeSpeedControl", True)(0), NumericUpDown)
-                        speed.Value = speed.Maximum
-                    End Sub)
+            box.Use(Of NumericUpDown)("MotorHomeSpeedControl", Sub(speed) speed.Value = speed.Maximum)
             box.Click("MotorHomeSpeedButton")
 
             Assert.Equal({"HomeMotorSpeed(-1, 26)", "HomeMotorSpeed(-1, 255)"}, box.Log())

@@ -114,18 +114,18 @@ Public Class MotorTests
             box.SetValue("MotorYInitialPositionControl", 2)
             box.SetValue("MotorZInitialPositionControl", 3)
             box.Click("AllMotorsPositionButton")
-            box.Run(Sub(f) DirectCast(f.Controls.Find("MotorGroupControl", True)(0), ComboBox).SelectedIndex = 3)
+            box.Use(Of ComboBox)("MotorGroupControl", Sub(group) group.SelectedIndex = 3)
             box.SetValue("MotorXInitialPositionControl", 31)
             box.SetValue("MotorYInitialPositionControl", 32)
             box.SetValue("MotorZInitialPositionControl", 33)
             box.Click("AllMotorsPositionButton")
 
             box.ClearLog()
-            box.Run(Sub(f) DirectCast(f.Controls.Find("MotorGroupControl", True)(0), ComboBox).SelectedIndex = 0)
+            box.Use(Of ComboBox)("MotorGroupControl", Sub(group) group.SelectedIndex = 0)
             Assert.Equal({"GetMotorPositionAllAxes(-1)"}, box.Log())
             Assert.Equal({"1", "2", "3"}, {box.Text("MotorXPositionLabel"), box.Text("MotorYPositionLabel"), box.Text("MotorZPositionLabel")})
 
-            box.Run(Sub(f) DirectCast(f.Controls.Find("MotorGroupControl", True)(0), ComboBox).SelectedIndex = 3)
+            box.Use(Of ComboBox)("MotorGroupControl", Sub(group) group.SelectedIndex = 3)
             Assert.Equal({"31", "32", "33"}, {box.Text("MotorXPositionLabel"), box.Text("MotorYPositionLabel"), box.Text("MotorZPositionLabel")})
         End Using
     End Sub

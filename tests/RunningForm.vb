@@ -36,38 +36,44 @@ Public NotInheritable Class RunningForm
         Return DirectCast(m_Form.Invoke(action, m_Form), T)
     End Function
 
-    Public Function Find(Of T As Control)(ByVal name As String) As T
-        Return [Get](Function(f) DirectCast(f.Controls.Find(name, True)(0), T))
+    Private Shared Function Named(ByVal f As Form, ByVal name As String) As Control
+        Return f.Controls.Find(name, True)(0)
     End Function
 
-    ''' <summary>Brings the control's tab to the front, as a user would before using it.</summary>
-    Public Sub Show(ByVal name As String)
+    Public Function Find(Of T As Control)(ByVal name As String) As T
+        Return [Get](Function(f) DirectCast(Named(f, name), T))
+    End Function
+
+    ''' <summary>
+    ''' Brings the control's tab to the front, as a user would before using it, then acts on the
+    ''' control on the form's thread.
+    ''' </summary>
+    Public Sub Use(Of T As Control)(ByVal name As String, ByVal action As Action(Of T))
         Run(Sub(f)
-                Dim c As Control = f.Controls.Find(name, True)(0)
-                Do Until TypeOf c Is TabPage
-                    c = c.Parent
+                Dim control As Control = Named(f, name)
+                Dim page As Control = control
+                Do Until TypeOf page Is TabPage
+                    page = page.Parent
                 Loop
-                DirectCast(c.Parent, TabControl).SelectedTab = DirectCast(c, TabPage)
+                DirectCast(page.Parent, TabControl).SelectedTab = DirectCast(page, TabPage)
+                action(DirectCast(control, T))
             End Sub)
     End Sub
 
     Public Sub Click(ByVal name As String)
-        Show(name)
-        Run(Sub(f) DirectCast(f.Controls.Find(name, True)(0), Button).PerformClick())
+        Use(Of Button)(name, Sub(button) button.PerformClick())
     End Sub
 
     Public Sub SetValue(ByVal name As String, ByVal value As Decimal)
-        Show(name)
-        Run(Sub(f) DirectCast(f.Controls.Find(name, True)(0), NumericUpDown).Value = value)
+        Use(Of NumericUpDown)(name, Sub(box) box.Value = value)
     End Sub
 
     Public Sub Flip(ByVal name As String, ByVal value As Boolean)
-        Show(name)
-        Run(Sub(f) DirectCast(f.Controls.Find(name, True)(0), Switch).Value = value)
+        Use(Of Switch)(name, Sub(switch) switch.Value = value)
     End Sub
 
     Public Function Text(ByVal name As String) As String
-        Return [Get](Function(f) f.Controls.Find(name, True)(0).Text)
+        Return [Get](Function(f) Named(f, name).Text)
     End Function
 
     Public Sub InitializeCommunication()

@@ -42,8 +42,8 @@ Public Class ShutterDacTests
             box.SetValue("DAC4Control", 1200)
             Assert.Equal(1200, box.Find(Of HScrollBar)("DAC4ScrollBar").Value)
 
-            box.Run(Sub(f)
-                        Dim bar As HScrollBar = DirectCast(f.Controls.Find("DAC12ScrollBar", True)(0), HScrollBar)
+            box.Use(Of HScrollBar)("DAC12ScrollBar",
+                    Sub(bar)
                         bar.Value = 700
                         GetType(ScrollBar).GetMethod("OnScroll", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(bar, {New ScrollEventArgs(ScrollEventType.EndScroll, 700)})
                     End Sub)
