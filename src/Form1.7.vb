@@ -616,13 +616,13 @@ Partial Public Class Form1
             If (Me.MotorZHomeBackoffControl.Value <> Decimal.Zero) Then
                 MoveMotor(motorGroupState, ZMotor, Convert.ToInt32(Me.MotorZHomeBackoffControl.Value), 1, 0)
             End If
-        End If
 
-        ' All three axes are zeroed after the backoff moves, so each axis reads 0 where it
-        ' stopped.
-        SetMotorInitialPosition(motorGroupState, XMotor, intializePosition)
-        SetMotorInitialPosition(motorGroupState, YMotor, intializePosition)
-        SetMotorInitialPosition(motorGroupState, ZMotor, intializePosition)
+            ' All three axes are zeroed after the backoff moves, so each axis reads 0 where it
+            ' stopped.
+            SetMotorInitialPosition(motorGroupState, XMotor, intializePosition)
+            SetMotorInitialPosition(motorGroupState, YMotor, intializePosition)
+            SetMotorInitialPosition(motorGroupState, ZMotor, intializePosition)
+        End If
 
         ' The stored positions and labels are reset together so the form shows the same values it
         ' holds.
