@@ -278,14 +278,14 @@ Partial Public Class Form1
     ''' The DLL writes into the three ByRef arguments. Pass variables or fields here, because a
     ''' literal or expression would discard the result.
     ''' </summary>
-    Private Declare Auto Function GetMotorPositionAllAxes Lib "SerialMotorBoxDll.dll" (ByVal motorGroup As Short, ByRef xMotor As Integer, ByRef yMotor As Integer, ByRef zMotor As Integer) As Integer
+    Private Declare Auto Function GetMotorPositionAllAxes Lib "SerialMotorBoxDll.dll" (ByVal motorGroup As Short, ByRef xPosition As Integer, ByRef yPosition As Integer, ByRef zPosition As Integer) As Integer
     ''' <summary>
     ''' Boolean parameters are marshaled by default as a 4-byte Win32 BOOL, so the DLL must read
     ''' them at that width.
     ''' </summary>
     Private Declare Auto Function SetShutterPulseGenerationCircuitry Lib "SerialMotorBoxDll.dll" (ByVal circuitState As Boolean) As Integer
     Private Declare Auto Function SetShutterState Lib "SerialMotorBoxDll.dll" (ByVal shutterNumber As Short, ByVal shutterState As Boolean) As Integer
-    Private Declare Auto Function SetShutterPulseDuration Lib "SerialMotorBoxDll.dll" (ByVal shutterNumber As Short, ByVal shutterState As Short) As Integer
+    Private Declare Auto Function SetShutterPulseDuration Lib "SerialMotorBoxDll.dll" (ByVal shutterNumber As Short, ByVal pulseDuration As Short) As Integer
     Private Declare Auto Function EnableDACs Lib "SerialMotorBoxDll.dll" () As Integer
     ''' <summary>
     ''' TriStateDACs and EnableDACs take no DAC number, so they cannot target a single output.
