@@ -13,6 +13,7 @@ Partial Public Class Form1
     End Sub
 
     Private m_DisableDACControls As Boolean = False
+    'Store information about whether the user has initialized the communications yet
     Private m_CommInitialized As Boolean = False
     ''' <summary>
     ''' A Visual Basic array bound is the upper index, so (2) gives three elements, 0 to 2, one for
@@ -23,6 +24,7 @@ Partial Public Class Form1
     ''' Each entry is a Byte, so only values from 0 to 255 fit.
     ''' </summary>
     Private m_ShutterPulseDuration(2) As Byte
+    'Define variables to be used for motor numbers
     ''' <summary>
     ''' These indices select elements of the three-element arrays above, so they must stay within 0
     ''' to 2.
@@ -48,7 +50,5 @@ Partial Public Class Form1
         ' freed.
         MyBase.Dispose(disposing)
     End Sub
-
-    'Required by the Windows Form Designer
 
 End Class

@@ -3,6 +3,7 @@ Partial Public Class Form1
 
 #Region " Windows Form Designer generated code "
 
+    'Required by the Windows Form Designer
     Private components As System.ComponentModel.IContainer
     ''' <summary>
     ''' WithEvents lets Handles clauses attach to these controls. Assigning a new control to a field
@@ -251,7 +252,6 @@ Partial Public Class Form1
     Friend WithEvents Label91 As System.Windows.Forms.Label
     Friend WithEvents DigitalOutputLed0 As NationalInstruments.UI.WindowsForms.Led
 #End Region
-    'Store information about whether the user has initialized the communications yet
     ''' <summary>
     ''' Integer matches the return type of GetMotorPosition and the ByRef Integer outputs of
     ''' GetMotorPositionAllAxes.
@@ -298,6 +298,5 @@ Partial Public Class Form1
     ''' </summary>
     Private Declare Auto Function SetDACOutput Lib "SerialMotorBoxDll.dll" (ByVal dacNumber As Short, ByVal dacValue As Short) As Integer
     Private Declare Auto Function SetMotorHomeSpeed Lib "SerialMotorBoxDll.dll" (ByVal motorGroup As Short, ByVal motor As Short, ByVal speed As Integer) As Integer
-    'Define variables to be used for motor numbers
 
 End Class
