@@ -1,5 +1,9 @@
 Public Class MotorTests
 
+    Private Shared Function Positions(ByVal box As RunningForm) As String()
+        Return {box.Text("MotorXPositionLabel"), box.Text("MotorYPositionLabel"), box.Text("MotorZPositionLabel")}
+    End Function
+
     <Fact>
     Public Sub SetAccelerationSendsOneAxisOrAllThree()
         Using box As New RunningForm()
@@ -84,7 +88,7 @@ Public Class MotorTests
             box.Click("AllMotorsMoveRelativeButton")
 
             Assert.Equal({"MoveMotorAllAxes(-1, 10, 20, 30, 0, 0)", "MoveMotorAllAxes(-1, 1, 2, 3, 1, 0)"}, box.Log())
-            Assert.Equal({"11", "22", "33"}, {box.Text("MotorXPositionLabel"), box.Text("MotorYPositionLabel"), box.Text("MotorZPositionLabel")})
+            Assert.Equal({"11", "22", "33"}, Positions(box))
         End Using
     End Sub
 
@@ -123,10 +127,10 @@ Public Class MotorTests
             box.ClearLog()
             box.Use(Of ComboBox)("MotorGroupControl", Sub(group) group.SelectedIndex = 0)
             Assert.Equal({"GetMotorPositionAllAxes(-1)"}, box.Log())
-            Assert.Equal({"1", "2", "3"}, {box.Text("MotorXPositionLabel"), box.Text("MotorYPositionLabel"), box.Text("MotorZPositionLabel")})
+            Assert.Equal({"1", "2", "3"}, Positions(box))
 
             box.Use(Of ComboBox)("MotorGroupControl", Sub(group) group.SelectedIndex = 3)
-            Assert.Equal({"31", "32", "33"}, {box.Text("MotorXPositionLabel"), box.Text("MotorYPositionLabel"), box.Text("MotorZPositionLabel")})
+            Assert.Equal({"31", "32", "33"}, Positions(box))
         End Using
     End Sub
 
